@@ -1,0 +1,3 @@
+Public Class BUSENJE
+
+End Class

@@ -1,0 +1,3 @@
+Public Class EMUCA
+
+End Class

@@ -1,0 +1,3 @@
+Public Class OKOV
+
+End Class

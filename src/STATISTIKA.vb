@@ -1,0 +1,3 @@
+Public Class STATISTIKA
+
+End Class

@@ -1,0 +1,3 @@
+Public Class UPUTSTVA
+
+End Class

@@ -1,0 +1,89 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test body on a thread of its own, as the program's UI thread: the default instances
+''' of My.Forms belong to a thread, so every test starts with new windows. Answer closes the dialogs
+''' that the body opens, the way a user would.
+''' </summary>
+Friend Module UI
+
+    ''' <summary>The captions of the dialogs answered in the running test, in order.</summary>
+    Friend Answered As List(Of String)
+
+    Private timers As List(Of System.Windows.Forms.Timer)
+
+    Friend ReadOnly Property Forms As PPWizard_5_2.My.MyProject.MyForms
+        Get
+            Return PPWizard_5_2.My.MyProject.Forms
+        End Get
+    End Property
+
+    Friend Sub Run(body As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim ui As New Thread(
+            Sub()
+                Answered = New List(Of String)
+                timers = New List(Of System.Windows.Forms.Timer)
+                Try
+                    body()
+                Catch ex As Exception
+                    failure = ExceptionDispatchInfo.Capture(ex)
+                Finally
+                    For Each t In timers
+                        t.Dispose()
+                    Next
+                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+        ui.Join()
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next dialogs that open with these results, one each. A file dialog is answered
+    ''' OK with the file typed into its name box when fileName is given.
+    ''' </summary>
+    Friend Sub Answer(ParamArray results() As DialogResult)
+        AnswerWith(Nothing, results)
+    End Sub
+
+    Friend Sub AnswerFile(fileName As String)
+        AnswerWith(fileName, {DialogResult.OK})
+    End Sub
+
+    Private Sub AnswerWith(fileName As String, results() As DialogResult)
+        Dim queue As New Queue(Of DialogResult)(results)
+        Dim done As New HashSet(Of Form)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso Not done.Contains(f))
+                If dialog Is Nothing Then Return
+                done.Add(dialog)
+                Answered.Add(dialog.Text)
+                Dim open = If(fileName Is Nothing, Nothing, Find(Of Button)(dialog).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open"))
+                If open IsNot Nothing Then
+                    Find(Of ComboBox)(dialog).First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                    open.PerformClick()
+                    queue.Dequeue()
+                Else
+                    dialog.DialogResult = queue.Dequeue()
+                End If
+                If queue.Count = 0 Then timer.Stop()
+            End Sub
+        timers.Add(timer)
+        timer.Start()
+    End Sub
+
+    Private Function Find(Of T As Control)(parent As Control) As IEnumerable(Of T)
+        Return parent.Controls.OfType(Of T)().Concat(parent.Controls.Cast(Of Control)().SelectMany(Function(c) Find(Of T)(c)))
+    End Function
+
+End Module
