@@ -25,6 +25,7 @@ Friend Module UI
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim ui As New Thread(
             Sub()
+                Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
                 Answered = New List(Of String)
                 timers = New List(Of System.Windows.Forms.Timer)
                 Try
@@ -41,9 +42,49 @@ Friend Module UI
                 End Try
             End Sub)
         ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
         ui.Start()
-        ui.Join()
+        If Not ui.Join(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("A dialog was left open.")
         If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>Form1's default instance, shown as the program shows it at its start.</summary>
+    Friend Function Main() As PPWizard_5_2.Form1
+        Forms.Form1.Show()
+        Return Forms.Form1
+    End Function
+
+    ''' <summary>Raises a control's event the way a mouse or key does, through its On method.</summary>
+    Friend Sub Raise(control As Control, onMethod As String, e As EventArgs)
+        GetType(Control).GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Runs body in a new empty working folder, where the saved lists go.</summary>
+    Friend Sub InTempFolder(body As Action)
+        Dim before = Environment.CurrentDirectory
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+        Try
+            body()
+        Finally
+            Environment.CurrentDirectory = before
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>Runs body and then puts back the user name stored under the registry value PPWizard.</summary>
+    Friend Sub KeepingStoredUser(body As Action)
+        Dim saved = Microsoft.Win32.Registry.CurrentUser.GetValue("PPWizard")
+        Try
+            body()
+        Finally
+            If saved Is Nothing Then
+                Microsoft.Win32.Registry.CurrentUser.DeleteValue("PPWizard", False)
+            Else
+                Microsoft.Win32.Registry.CurrentUser.SetValue("PPWizard", saved)
+            End If
+        End Try
     End Sub
 
     ''' <summary>
