@@ -4,9 +4,9 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs each test body on a thread of its own, as the program's UI thread: the default instances
-''' of My.Forms belong to a thread, so every test starts with new windows. Answer closes the dialogs
-''' that the body opens, the way a user would.
+''' Runs each test body on a thread of its own, in the invariant culture, as the program's UI
+''' thread: the default instances of My.Forms belong to a thread, so every test starts with new
+''' windows. Answer closes the dialogs that the body opens, the way a user would.
 ''' </summary>
 Friend Module UI
 
