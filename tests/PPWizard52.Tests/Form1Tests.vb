@@ -193,7 +193,7 @@ Public Class Form1Tests
                         Assert.Single(f.ListView1.Items)
                         Answer(DialogResult.Yes)
                         f.btnNOVO.PerformClick()
-                        AnswerFile(txt)
+                        Answer(DialogResult.OK, txt)
                         f.Button3.PerformClick()
                         Assert.Equal({"MARKO", "19", "IV ACAI 19MM"}, {f.tbKUPAC.Text, f.ComboBox1.Text, f.cmbMATERIJAL.Text})
                         Assert.Equal(saved, Columns(f.ListView1.Items.Cast(Of ListViewItem)().Single()))

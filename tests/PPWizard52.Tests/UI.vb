@@ -88,36 +88,23 @@ Friend Module UI
     End Sub
 
     ''' <summary>
-    ''' Answers the next dialogs that open with these results, one each. A file dialog is answered
-    ''' OK with the file typed into its name box when fileName is given.
+    ''' Answers the next dialog that opens with this result. A file dialog is answered OK with the
+    ''' file typed into its name box when fileName is given.
     ''' </summary>
-    Friend Sub Answer(ParamArray results() As DialogResult)
-        AnswerWith(Nothing, results)
-    End Sub
-
-    Friend Sub AnswerFile(fileName As String)
-        AnswerWith(fileName, {DialogResult.OK})
-    End Sub
-
-    Private Sub AnswerWith(fileName As String, results() As DialogResult)
-        Dim queue As New Queue(Of DialogResult)(results)
-        Dim done As New HashSet(Of Form)
+    Friend Sub Answer(result As DialogResult, Optional fileName As String = Nothing)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso Not done.Contains(f))
+                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
                 If dialog Is Nothing Then Return
-                done.Add(dialog)
+                timer.Stop()
                 Answered.Add(dialog.Text)
-                Dim open = If(fileName Is Nothing, Nothing, Find(Of Button)(dialog).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open"))
-                If open IsNot Nothing Then
-                    Find(Of ComboBox)(dialog).First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                    open.PerformClick()
-                    queue.Dequeue()
+                If fileName Is Nothing Then
+                    dialog.DialogResult = result
                 Else
-                    dialog.DialogResult = queue.Dequeue()
+                    Find(Of ComboBox)(dialog).First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                    Find(Of Button)(dialog).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
                 End If
-                If queue.Count = 0 Then timer.Stop()
             End Sub
         timers.Add(timer)
         timer.Start()
