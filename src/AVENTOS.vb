@@ -149,17 +149,23 @@ Public Class AVENTOS
             ' Nothing else happens after this message, because every block below needs a checked
             ' type.
             MsgBox("Izaberite vrstu Aventosa!", , "Upozorenje")
+        ElseIf Not IsNumeric(txtSIRINAKORPUSA.Text) Or Not IsNumeric(txtVISINAKORPUSA.Text) Then
+            ' Backspace or a paste can leave a size that is not a number, which the late-bound
+            ' comparisons below cannot convert.
+            MsgBox("Molim unesite broj!", , "Upozorenje")
+            Exit Sub
         End If
 
         If chbHKS.Checked Then
             ' Text is compared to numbers through late-bound conversion, so both fields must hold
-            ' a number.
+            ' a number, which the check above makes sure of.
             If txtVISINAKORPUSA.Text > 400 Then
                 Label13.Visible = True
                 txtFAKTORSNAGE.Text = ""
                 txtSIFRAFS.Text = ""
             Else
                 Label13.Visible = False
+                txtSIFRAFS.Text = ""
                 ' Example: width 600, height 300 gives 300 * (0.6 * 0.3 * 12.5 + 0.2) = 300 * 2.45
                 ' = 735, which selects 20K2C00.
                 txtFAKTORSNAGE.Text = txtVISINAKORPUSA.Text * ((txtSIRINAKORPUSA.Text / 1000) * (txtVISINAKORPUSA.Text / 1000) * 12.5 + 0.2)
@@ -179,12 +185,13 @@ Public Class AVENTOS
         End If
 
         If chbHK.Checked Then
-            If txtVISINAKORPUSA.Text < 250 Or txtVISINAKORPUSA.Text > 600 Then
+            If txtVISINAKORPUSA.Text < 205 Or txtVISINAKORPUSA.Text > 600 Then
                 Label13.Visible = True
                 txtFAKTORSNAGE.Text = ""
                 txtSIFRAFS.Text = ""
             Else
                 Label13.Visible = False
+                txtSIFRAFS.Text = ""
                 txtFAKTORSNAGE.Text = txtVISINAKORPUSA.Text * ((txtSIRINAKORPUSA.Text / 1000) * (txtVISINAKORPUSA.Text / 1000) * 12.5 + 0.2)
                 ' As with HKS, the last matching band wins where ranges overlap. For example, LF
                 ' 1200 ends as 20K2300.05.
@@ -209,8 +216,11 @@ Public Class AVENTOS
                 Label13.Visible = True
                 txtFAKTORSNAGE.Text = ""
                 txtSIFRAFS.Text = ""
+                txtSIFRADP.Text = ""
             Else
                 Label13.Visible = False
+                txtSIFRAFS.Text = ""
+                txtSIFRADP.Text = ""
                 txtFAKTORSNAGE.Text = txtVISINAKORPUSA.Text * ((txtSIRINAKORPUSA.Text / 1000) * (txtVISINAKORPUSA.Text / 1000) * 12.5 + 0.2)
                 If txtFAKTORSNAGE.Text > 13500 And txtFAKTORSNAGE.Text < 25900 Then
                     txtSIFRAFS.Text = "20F2800.05"
@@ -226,7 +236,7 @@ Public Class AVENTOS
                 End If
                 ' These height bands overlap, and the last match wins. For example, height 565
                 ' gives 20F3500 and height 800 gives 20F3900.
-                If txtVISINAKORPUSA.Text > 480 And txtVISINAKORPUSA.Text < 570 Then
+                If txtVISINAKORPUSA.Text >= 480 And txtVISINAKORPUSA.Text < 570 Then
                     txtSIFRADP.Text = "20F3200"
                 End If
                 If txtVISINAKORPUSA.Text > 560 And txtVISINAKORPUSA.Text < 710 Then
@@ -235,7 +245,7 @@ Public Class AVENTOS
                 If txtVISINAKORPUSA.Text > 700 And txtVISINAKORPUSA.Text < 900 Then
                     txtSIFRADP.Text = "20F3800"
                 End If
-                If txtVISINAKORPUSA.Text > 760 And txtVISINAKORPUSA.Text < 1040 Then
+                If txtVISINAKORPUSA.Text > 760 And txtVISINAKORPUSA.Text <= 1040 Then
                     txtSIFRADP.Text = "20F3900"
                 End If
 
@@ -247,9 +257,12 @@ Public Class AVENTOS
                 Label13.Visible = True
                 txtFAKTORSNAGE.Text = ""
                 txtSIFRAFS.Text = ""
+                txtSIFRADP.Text = ""
 
             Else
                 Label13.Visible = False
+                txtSIFRAFS.Text = ""
+                txtSIFRADP.Text = ""
                 ' Unlike the other types, HL's factor is not multiplied by the height. Example:
                 ' width 800, height 450 gives 0.8 * 0.45 * 12.5 + 0.2 = 4.7.
                 txtFAKTORSNAGE.Text = ((txtSIRINAKORPUSA.Text / 1000) * (txtVISINAKORPUSA.Text / 1000) * 12.5 + 0.2)
@@ -257,57 +270,57 @@ Public Class AVENTOS
                 ' Each rule needs both a factor band and a height band, and each match sets both
                 ' codes. The last match in source order wins. For width 800 and height 450 (LF
                 ' 4.7), only the 400–550 group matches, giving 20L2500.05 and 20L3800.05.
-                If txtFAKTORSNAGE.Text > 1.25 And txtFAKTORSNAGE.Text < 4.25 And txtVISINAKORPUSA.Text > 300 And txtVISINAKORPUSA.Text < 349 Then
+                If txtFAKTORSNAGE.Text > 1.25 And txtFAKTORSNAGE.Text < 4.25 And txtVISINAKORPUSA.Text >= 300 And txtVISINAKORPUSA.Text <= 349 Then
                     txtSIFRAFS.Text = "20L2100.05"
                     txtSIFRADP.Text = "20L3200.05"
                 End If
-                If txtFAKTORSNAGE.Text > 3.5 And txtFAKTORSNAGE.Text < 7.25 And txtVISINAKORPUSA.Text > 300 And txtVISINAKORPUSA.Text < 349 Then
+                If txtFAKTORSNAGE.Text > 3.5 And txtFAKTORSNAGE.Text < 7.25 And txtVISINAKORPUSA.Text >= 300 And txtVISINAKORPUSA.Text <= 349 Then
                     txtSIFRAFS.Text = "20L2300.05"
                     txtSIFRADP.Text = "20L3200.05"
                 End If
-                If txtFAKTORSNAGE.Text > 6.5 And txtFAKTORSNAGE.Text < 12 And txtVISINAKORPUSA.Text > 300 And txtVISINAKORPUSA.Text < 349 Then
+                If txtFAKTORSNAGE.Text > 6.5 And txtFAKTORSNAGE.Text < 12 And txtVISINAKORPUSA.Text >= 300 And txtVISINAKORPUSA.Text <= 349 Then
                     txtSIFRAFS.Text = "20L2500.05"
                     txtSIFRADP.Text = "20L3200.05"
                 End If
-                If txtFAKTORSNAGE.Text > 11 And txtFAKTORSNAGE.Text < 20 And txtVISINAKORPUSA.Text > 300 And txtVISINAKORPUSA.Text < 349 Then
+                If txtFAKTORSNAGE.Text > 11 And txtFAKTORSNAGE.Text < 20 And txtVISINAKORPUSA.Text >= 300 And txtVISINAKORPUSA.Text <= 349 Then
                     txtSIFRAFS.Text = "20L2700.05"
                     txtSIFRADP.Text = "20L3200.05"
                 End If
 
-                If txtFAKTORSNAGE.Text > 1.25 And txtFAKTORSNAGE.Text < 2.5 And txtVISINAKORPUSA.Text > 350 And txtVISINAKORPUSA.Text < 399 Then
+                If txtFAKTORSNAGE.Text > 1.25 And txtFAKTORSNAGE.Text < 2.5 And txtVISINAKORPUSA.Text >= 350 And txtVISINAKORPUSA.Text <= 399 Then
                     txtSIFRAFS.Text = "20L2100.05"
                     txtSIFRADP.Text = "20L3500.05"
                 End If
-                If txtFAKTORSNAGE.Text > 1.75 And txtFAKTORSNAGE.Text < 5 And txtVISINAKORPUSA.Text > 350 And txtVISINAKORPUSA.Text < 399 Then
+                If txtFAKTORSNAGE.Text > 1.75 And txtFAKTORSNAGE.Text < 5 And txtVISINAKORPUSA.Text >= 350 And txtVISINAKORPUSA.Text <= 399 Then
                     txtSIFRAFS.Text = "20L2300.05"
                     txtSIFRADP.Text = "20L3500.05"
                 End If
-                If txtFAKTORSNAGE.Text > 4.25 And txtFAKTORSNAGE.Text < 9 And txtVISINAKORPUSA.Text > 350 And txtVISINAKORPUSA.Text < 399 Then
+                If txtFAKTORSNAGE.Text > 4.25 And txtFAKTORSNAGE.Text < 9 And txtVISINAKORPUSA.Text >= 350 And txtVISINAKORPUSA.Text <= 399 Then
                     txtSIFRAFS.Text = "20L2500.05"
                     txtSIFRADP.Text = "20L3500.05"
                 End If
-                If txtFAKTORSNAGE.Text > 8 And txtFAKTORSNAGE.Text < 14.75 And txtVISINAKORPUSA.Text > 350 And txtVISINAKORPUSA.Text < 399 Then
+                If txtFAKTORSNAGE.Text > 8 And txtFAKTORSNAGE.Text < 14.75 And txtVISINAKORPUSA.Text >= 350 And txtVISINAKORPUSA.Text <= 399 Then
                     txtSIFRAFS.Text = "20L2700.05"
                     txtSIFRADP.Text = "20L3500.05"
                 End If
-                If txtFAKTORSNAGE.Text > 13.5 And txtFAKTORSNAGE.Text < 20 And txtVISINAKORPUSA.Text > 350 And txtVISINAKORPUSA.Text < 399 Then
+                If txtFAKTORSNAGE.Text > 13.5 And txtFAKTORSNAGE.Text < 20 And txtVISINAKORPUSA.Text >= 350 And txtVISINAKORPUSA.Text <= 399 Then
                     txtSIFRAFS.Text = "20L2900.05"
                     txtSIFRADP.Text = "20L3500.05"
                 End If
 
-                If txtFAKTORSNAGE.Text > 1.75 And txtFAKTORSNAGE.Text < 3.5 And txtVISINAKORPUSA.Text > 400 And txtVISINAKORPUSA.Text < 550 Then
+                If txtFAKTORSNAGE.Text > 1.75 And txtFAKTORSNAGE.Text < 3.5 And txtVISINAKORPUSA.Text >= 400 And txtVISINAKORPUSA.Text < 550 Then
                     txtSIFRAFS.Text = "20L2300.05"
                     txtSIFRADP.Text = "20L3800.05"
                 End If
-                If txtFAKTORSNAGE.Text > 2.75 And txtFAKTORSNAGE.Text < 6.75 And txtVISINAKORPUSA.Text > 400 And txtVISINAKORPUSA.Text < 550 Then
+                If txtFAKTORSNAGE.Text > 2.75 And txtFAKTORSNAGE.Text < 6.75 And txtVISINAKORPUSA.Text >= 400 And txtVISINAKORPUSA.Text < 550 Then
                     txtSIFRAFS.Text = "20L2500.05"
                     txtSIFRADP.Text = "20L3800.05"
                 End If
-                If txtFAKTORSNAGE.Text > 5.75 And txtFAKTORSNAGE.Text < 11.75 And txtVISINAKORPUSA.Text > 400 And txtVISINAKORPUSA.Text < 550 Then
+                If txtFAKTORSNAGE.Text > 5.75 And txtFAKTORSNAGE.Text < 11.75 And txtVISINAKORPUSA.Text >= 400 And txtVISINAKORPUSA.Text < 550 Then
                     txtSIFRAFS.Text = "20L2700.05"
                     txtSIFRADP.Text = "20L3800.05"
                 End If
-                If txtFAKTORSNAGE.Text > 10.5 And txtFAKTORSNAGE.Text < 20 And txtVISINAKORPUSA.Text > 400 And txtVISINAKORPUSA.Text < 550 Then
+                If txtFAKTORSNAGE.Text > 10.5 And txtFAKTORSNAGE.Text < 20 And txtVISINAKORPUSA.Text >= 400 And txtVISINAKORPUSA.Text < 550 Then
                     txtSIFRAFS.Text = "20L2900.05"
                     txtSIFRADP.Text = "20L3800.05"
                 End If
@@ -315,15 +328,15 @@ Public Class AVENTOS
                 ' This height band overlaps the 400–550 group above. For heights 451–549, these
                 ' rules are checked later, so they override it when their factor band also
                 ' matches.
-                If txtFAKTORSNAGE.Text > 2 And txtFAKTORSNAGE.Text < 5.25 And txtVISINAKORPUSA.Text > 450 And txtVISINAKORPUSA.Text < 580 Then
+                If txtFAKTORSNAGE.Text > 2 And txtFAKTORSNAGE.Text < 5.25 And txtVISINAKORPUSA.Text > 450 And txtVISINAKORPUSA.Text <= 580 Then
                     txtSIFRAFS.Text = "20L2500.05"
                     txtSIFRADP.Text = "20L3900.05"
                 End If
-                If txtFAKTORSNAGE.Text > 4.25 And txtFAKTORSNAGE.Text < 9.25 And txtVISINAKORPUSA.Text > 450 And txtVISINAKORPUSA.Text < 580 Then
+                If txtFAKTORSNAGE.Text > 4.25 And txtFAKTORSNAGE.Text < 9.25 And txtVISINAKORPUSA.Text > 450 And txtVISINAKORPUSA.Text <= 580 Then
                     txtSIFRAFS.Text = "20L2700.05"
                     txtSIFRADP.Text = "20L3900.05"
                 End If
-                If txtFAKTORSNAGE.Text > 8.25 And txtFAKTORSNAGE.Text < 16.5 And txtVISINAKORPUSA.Text > 450 And txtVISINAKORPUSA.Text < 580 Then
+                If txtFAKTORSNAGE.Text > 8.25 And txtFAKTORSNAGE.Text < 16.5 And txtVISINAKORPUSA.Text > 450 And txtVISINAKORPUSA.Text <= 580 Then
                     txtSIFRAFS.Text = "20L2900.05"
                     txtSIFRADP.Text = "20L3900.05"
                 End If

@@ -128,6 +128,10 @@ Partial Public Class Form1
             Dim Item As ListViewItem = ListView1.SelectedItems(0)
             Item.Remove()
 
+            ' The rows after the removed one move up, so they are numbered again from 1.
+            For I As Integer = 0 To ListView1.Items.Count - 1
+                ListView1.Items(I).Text = (I + 1) & ".".ToString
+            Next
 
             tb1MJERA.Text = "0"
 
@@ -154,10 +158,6 @@ Partial Public Class Form1
             tb1MJERA.Text = Item.SubItems(1).Text
             tb2MJERA.Text = Item.SubItems(3).Text
             tbKOM.Text = Item.SubItems(5).Text
-            rtbKANTL.Text = Item.SubItems(6).Text
-            rtbKANTDO.Text = Item.SubItems(7).Text
-            rtbKANTD.Text = Item.SubItems(8).Text
-            rtbKANTG.Text = Item.SubItems(9).Text
             tbNAPOMENA.Text = Item.SubItems(10).Text
             RichTextBox1.Text = Item.SubItems(11).Text
             RichTextBox4.Text = Item.SubItems(12).Text
@@ -166,56 +166,61 @@ Partial Public Class Form1
 
 
             ' Setting a box here fires its CheckedChanged handler when the state changes, and that
-            ' handler rewrites the edge text from the current cmbMEL or cmbABS selection, or
-            ' clears it.
-            If RichTextBox1.Text = "M" Then
+            ' handler rewrites the edge text and code from the current cmbMEL or cmbABS selection,
+            ' or clears them. The boxes therefore follow the row's own codes, and the row's edge
+            ' names are copied after them.
+            If Item.SubItems(11).Text = "M" Then
                 chbLM.Checked = True
             Else
                 chbLM.Checked = False
             End If
 
-            If RichTextBox4.Text = "M" Then
+            If Item.SubItems(12).Text = "M" Then
                 chb2DM.Checked = True
             Else
                 chb2DM.Checked = False
             End If
 
-            If RichTextBox2.Text = "M" Then
+            If Item.SubItems(13).Text = "M" Then
                 chb1DM.Checked = True
             Else
                 chb1DM.Checked = False
             End If
 
-            If RichTextBox3.Text = "M" Then
+            If Item.SubItems(14).Text = "M" Then
                 chb2GM.Checked = True
             Else
                 chb2GM.Checked = False
             End If
 
-            If RichTextBox1.Text = "A" Then
+            If Item.SubItems(11).Text = "A" Then
                 chb1LA.Checked = True
             Else
                 chb1LA.Checked = False
             End If
 
-            If RichTextBox4.Text = "A" Then
+            If Item.SubItems(12).Text = "A" Then
                 chb2DA.Checked = True
             Else
                 chb2DA.Checked = False
             End If
 
-            If RichTextBox2.Text = "A" Then
+            If Item.SubItems(13).Text = "A" Then
                 chb1DA.Checked = True
             Else
                 chb1DA.Checked = False
             End If
 
-            If RichTextBox3.Text = "A" Then
+            If Item.SubItems(14).Text = "A" Then
                 chg2GA.Checked = True
             Else
                 chg2GA.Checked = False
             End If
 
+            rtbKANTL.Text = Item.SubItems(6).Text
+            rtbKANTDO.Text = Item.SubItems(7).Text
+            rtbKANTD.Text = Item.SubItems(8).Text
+            rtbKANTG.Text = Item.SubItems(9).Text
 
         End If
         '************************************
@@ -227,6 +232,16 @@ Partial Public Class Form1
         If ListView1.SelectedItems.Count > 0 Then
             ''ZA ODREĐI SELECTED INDEX UZIMA SE LISTVIEW(0)
             Dim Item As ListViewItem = ListView1.SelectedItems(0)
+            ' The 140 mm minimum of PRIHVATI holds here too; an edge that cannot be done leaves
+            ' the row as it was.
+            Dim RCHJEDNA As Integer
+            Dim RCHDVA As Integer
+            Integer.TryParse(tb1MJERA.Text, RCHJEDNA)
+            Integer.TryParse(tb2MJERA.Text, RCHDVA)
+            If RCHJEDNA < 140 And chbLM.Checked = True Or RCHJEDNA < 140 And chb1DM.Checked = True Or RCHJEDNA < 140 And chb1LA.Checked = True Or RCHJEDNA < 140 And chb1DA.Checked = True Or RCHDVA < 140 And chb2DM.Checked = True Or RCHDVA < 140 And chb2GM.Checked = True Or RCHDVA < 140 And chb2DA.Checked = True Or RCHDVA < 140 And chg2GA.Checked = True Then
+                MsgBox("NE MOZE SE KANTIRATI!" & vbCrLf & "MINIMALNA SIRINA JE 140 mm" & vbCrLf & "U NAPOMENU NAVEDITE KOJU MJERU ZELITE!", , "Upozorenje")
+                Exit Sub
+            End If
             ' Writes back the same indexes. The row number and the "X" and "mm" columns are left
             ' unchanged.
             Item.SubItems(1).Text = tb1MJERA.Text

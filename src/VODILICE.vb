@@ -18,6 +18,11 @@ Public Class VODILICE
         If txtSVJETLIOTVOR.Text = "" Then
             MsgBox("Upisite velicinu svijetlog otvora elementa!", MsgBoxStyle.OkOnly, "Upozorenje")
         End If
+        ' A pasted width that is not a number is dropped, so it counts as missing below.
+        If txtSVJETLIOTVOR.Text <> "" And Not IsNumeric(txtSVJETLIOTVOR.Text) Then
+            MsgBox("Molim unesite broj!", MsgBoxStyle.OkOnly, "Upozorenje")
+            txtSVJETLIOTVOR.Text = ""
+        End If
 
         ' Each model has its own If rather than an ElseIf. Because the names all differ, at most
         ' one size block matches per click. The name compared here must match the item text in the
@@ -26,9 +31,9 @@ Public Class VODILICE
             ' Subtracting a number from Text relies on implicit conversion. The width string
             ' becomes a number, and the result goes back into Text as a string. For a 600 mm
             ' opening, METABOX gives 600 - 32 = 568 for both the bottom and the back. The
-            ' conversion needs the width to contain digits only, which the KeyPress filter
-            ' enforces for typed keys. A width under 32 gives a negative size, and nothing here
-            ' rejects it.
+            ' conversion needs the width to be a number, which the KeyPress filter enforces for
+            ' typed keys and the check above for pasted text. A width under 32 gives a negative
+            ' size, and nothing here rejects it.
             txtSIRINAVOD.Text = txtSVJETLIOTVOR.Text - 32
             ' METABOX depth is the nominal length minus 2, for example 500 gives 498 and 300 gives
             ' 298.
@@ -446,12 +451,12 @@ Public Class VODILICE
         End If
 
 
-        ' Only the plain LADICA models hide the size boxes and their labels. Every other model,
-        ' and an empty selection, falls into the Else and makes them visible again, so visibility
-        ' is set afresh on each click. This check runs after all the TANDEMBOX blocks and before
-        ' the SMART SLIDE blocks. For LADICA it writes only the model name, so sizes from an
-        ' earlier run stay in the hidden boxes.
-        If txtSVJETLIOTVOR.Text <> "" And cmbVODILICA.Text = "VODILICA LADICA 250" Or cmbVODILICA.Text = "VODILICA LADICA 300" Or cmbVODILICA.Text = "VODILICA LADICA 350" Or cmbVODILICA.Text = "VODILICA LADICA 400" Or cmbVODILICA.Text = "VODILICA LADICA 450" Or cmbVODILICA.Text = "VODILICA LADICA 500" Then
+        ' Only the plain LADICA models with a width hide the size boxes and their labels. Every
+        ' other model, a missing width and an empty selection fall into the Else, which makes
+        ' them visible again, so visibility is set afresh on each click. This check runs after all
+        ' the TANDEMBOX blocks and before the SMART SLIDE blocks. For LADICA it writes only the
+        ' model name, so sizes from an earlier run stay in the hidden boxes.
+        If txtSVJETLIOTVOR.Text <> "" And (cmbVODILICA.Text = "VODILICA LADICA 250" Or cmbVODILICA.Text = "VODILICA LADICA 300" Or cmbVODILICA.Text = "VODILICA LADICA 350" Or cmbVODILICA.Text = "VODILICA LADICA 400" Or cmbVODILICA.Text = "VODILICA LADICA 450" Or cmbVODILICA.Text = "VODILICA LADICA 500") Then
 
             txtSIRINAVOD.Visible = False
             txtDUBINAVOD.Visible = False
@@ -599,11 +604,10 @@ Public Class VODILICE
 
                 Label11.Text = ""
 
-            ' Within the 118 METABOX group, only the picture is set here. Label11 keeps whatever
-            ' text it had from the previous selection.
             Case "METABOX FDS 118x300"
                 ptbVODILICE.Image = My.Resources.MB_118_300_V
 
+                Label11.Text = ""
             Case "METABOX FDS 118x350"
                 ptbVODILICE.Image = My.Resources.MB_118_300_V
 
@@ -611,6 +615,7 @@ Public Class VODILICE
             Case "METABOX FDS 118x400"
                 ptbVODILICE.Image = My.Resources.MB_118_300_V
 
+                Label11.Text = ""
             Case "METABOX FDS 118x450"
                 ptbVODILICE.Image = My.Resources.MB_118_300_V
 

@@ -82,6 +82,36 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SelectingRow_KeepsItsOwnEdges_AzurirajKeepsThe140Rule()
+        Run(Sub()
+                Dim f = Main()
+                f.cmbMEL.SelectedItem = "MEL-DEKOR"
+                Piece(f, "600", "400", "1")
+                f.chbLM.Checked = True
+                f.btnPRIHVATI.PerformClick()
+                f.cmbMEL.SelectedItem = "MEL-ISTI"
+                Piece(f, "600", "400", "1")
+                f.chb1LA.Checked = True
+                f.btnPRIHVATI.PerformClick()
+                f.ListView1.Items(0).Selected = True
+                Assert.Equal({"MEL-DEKOR", "M"}, {f.rtbKANTL.Text, f.RichTextBox1.Text})
+                ' The next row's A box is checked although the M box of that side was.
+                f.ListView1.SelectedItems.Clear()
+                f.ListView1.Items(1).Selected = True
+                Assert.True(f.chb1LA.Checked AndAlso Not f.chbLM.Checked)
+                f.btnAZURIRAJ.PerformClick()
+                Assert.Equal({"ABS-ISTI", "A"}, {f.ListView1.Items(1).SubItems(6).Text, f.ListView1.Items(1).SubItems(11).Text})
+                f.ListView1.SelectedItems.Clear()
+                f.ListView1.Items(1).Selected = True
+                f.tb1MJERA.Text = "100"
+                Answer(DialogResult.OK)
+                f.btnAZURIRAJ.PerformClick()
+                Assert.Equal({"Upozorenje"}, Answered)
+                Assert.Equal("600", f.ListView1.Items(1).SubItems(1).Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EdgeBoxes_MAndAOnOneSideExcludeEachOther_PanelsFlipOnlyAWholeGroup()
         Run(Sub()
                 Dim f = Main()

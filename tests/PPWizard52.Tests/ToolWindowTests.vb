@@ -64,9 +64,13 @@ Public Class ToolWindowTests
                 Assert.True(a.Visible)
                 Assert.Equal({"735", "20K2C00", ""}, Lift(a, a.chbHKS, "600", "300"))
                 Assert.Equal({"1280", "20K2300.05", ""}, Lift(a, a.chbHK, "600", "400"))
+                ' HK takes heights from 205 mm, as its note says.
+                Assert.Equal({"649", "20K2300.05", ""}, Lift(a, a.chbHK, "1000", "220"))
                 Assert.Equal({"2820", "20F2200.05", "20F3500"}, Lift(a, a.chbHF, "600", "600"))
                 Assert.True(a.txtSIFRADP.Visible)
                 Assert.Equal({"4.7", "20L2500.05", "20L3800.05"}, Lift(a, a.chbHL, "800", "450"))
+                ' A height on the edge of a band, such as 400, is in that band.
+                Assert.Equal({"4.2", "20L2500.05", "20L3800.05"}, Lift(a, a.chbHL, "800", "400"))
                 Assert.Equal("AVENTOS HL", a.txtAVENTOS.Text)
                 Assert.False(a.chbHKS.Checked OrElse a.chbHK.Checked OrElse a.chbHF.Checked)
                 Assert.False(a.Label13.Visible)
@@ -74,7 +78,7 @@ Public Class ToolWindowTests
     End Sub
 
     <Fact>
-    Public Sub Aventos_HeightOutOfRangeShowsLabel13_NoTypeWarns()
+    Public Sub Aventos_HeightOutOfRangeShowsLabel13_FactorInNoBandLeavesNoCode_NoTypeOrNoNumberWarns()
         Run(Sub()
                 Main().btnAVENTOS.PerformClick()
                 Dim a = Forms.AVENTOS
@@ -82,6 +86,10 @@ Public Class ToolWindowTests
                 a.Button2.PerformClick()
                 Assert.Equal({"Upozorenje"}, Answered)
                 Lift(a, a.chbHK, "600", "400")
+                Assert.Equal({"80", "", ""}, Lift(a, a.chbHK, "0", "400"))
+                Answer(DialogResult.OK)
+                Lift(a, a.chbHK, "600", "")
+                Assert.Equal({"Upozorenje", "Upozorenje"}, Answered)
                 Assert.Equal({"", "", ""}, Lift(a, a.chbHKS, "600", "450"))
                 Assert.True(a.Label13.Visible)
                 Assert.Equal({"", ""}, Lift(a, a.chbHK, "600", "200").Take(2))
