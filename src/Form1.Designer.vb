@@ -64,7 +64,7 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Panel4 = New System.Windows.Forms.Panel
-        Me.chg2GA = New System.Windows.Forms.CheckBox
+        Me.chb2GA = New System.Windows.Forms.CheckBox
         Me.chb1DA = New System.Windows.Forms.CheckBox
         Me.chb2DA = New System.Windows.Forms.CheckBox
         Me.chb1LA = New System.Windows.Forms.CheckBox
@@ -72,7 +72,7 @@ Partial Class Form1
         Me.chb2GM = New System.Windows.Forms.CheckBox
         Me.chb1DM = New System.Windows.Forms.CheckBox
         Me.chb2DM = New System.Windows.Forms.CheckBox
-        Me.chbLM = New System.Windows.Forms.CheckBox
+        Me.chb1LM = New System.Windows.Forms.CheckBox
         Me.cmbMATERIJAL = New System.Windows.Forms.ComboBox
         Me.Button5 = New System.Windows.Forms.Button
         Me.btnIZLAZ = New System.Windows.Forms.Button
@@ -714,7 +714,7 @@ Partial Class Form1
         '
         Me.Panel4.BackColor = System.Drawing.Color.Silver
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Panel4.Controls.Add(Me.chg2GA)
+        Me.Panel4.Controls.Add(Me.chb2GA)
         Me.Panel4.Controls.Add(Me.chb1DA)
         Me.Panel4.Controls.Add(Me.chb2DA)
         Me.Panel4.Controls.Add(Me.chb1LA)
@@ -724,16 +724,16 @@ Partial Class Form1
         Me.Panel4.TabIndex = 9
         Me.Panel4.TabStop = True
         '
-        'chg2GA
+        'chb2GA
         '
-        Me.chg2GA.AutoSize = True
-        Me.chg2GA.Location = New System.Drawing.Point(51, 7)
-        Me.chg2GA.Name = "chg2GA"
-        Me.chg2GA.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.chg2GA.Size = New System.Drawing.Size(40, 17)
-        Me.chg2GA.TabIndex = 3
-        Me.chg2GA.Text = "2G"
-        Me.chg2GA.UseVisualStyleBackColor = True
+        Me.chb2GA.AutoSize = True
+        Me.chb2GA.Location = New System.Drawing.Point(51, 7)
+        Me.chb2GA.Name = "chb2GA"
+        Me.chb2GA.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.chb2GA.Size = New System.Drawing.Size(40, 17)
+        Me.chb2GA.TabIndex = 3
+        Me.chb2GA.Text = "2G"
+        Me.chb2GA.UseVisualStyleBackColor = True
         '
         'chb1DA
         '
@@ -773,7 +773,7 @@ Partial Class Form1
         Me.Panel3.Controls.Add(Me.chb2GM)
         Me.Panel3.Controls.Add(Me.chb1DM)
         Me.Panel3.Controls.Add(Me.chb2DM)
-        Me.Panel3.Controls.Add(Me.chbLM)
+        Me.Panel3.Controls.Add(Me.chb1LM)
         Me.Panel3.Location = New System.Drawing.Point(6, 350)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(124, 132)
@@ -811,15 +811,15 @@ Partial Class Form1
         Me.chb2DM.Text = "2D"
         Me.chb2DM.UseVisualStyleBackColor = True
         '
-        'chbLM
+        'chb1LM
         '
-        Me.chbLM.AutoSize = True
-        Me.chbLM.Location = New System.Drawing.Point(8, 58)
-        Me.chbLM.Name = "chbLM"
-        Me.chbLM.Size = New System.Drawing.Size(38, 17)
-        Me.chbLM.TabIndex = 0
-        Me.chbLM.Text = "1L"
-        Me.chbLM.UseVisualStyleBackColor = True
+        Me.chb1LM.AutoSize = True
+        Me.chb1LM.Location = New System.Drawing.Point(8, 58)
+        Me.chb1LM.Name = "chb1LM"
+        Me.chb1LM.Size = New System.Drawing.Size(38, 17)
+        Me.chb1LM.TabIndex = 0
+        Me.chb1LM.Text = "1L"
+        Me.chb1LM.UseVisualStyleBackColor = True
         '
         'cmbMATERIJAL
         '

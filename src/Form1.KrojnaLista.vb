@@ -26,9 +26,9 @@ Partial Public Class Form1
         '**************************************************************
         If tbKUPAC.Text = "" Or cmbMATERIJAL.Text = "" Or ComboBox1.Text = "" Or tb1MJERA.Text = "" Or tb2MJERA.Text = "" Or tbKOM.Text = "" Then
             MsgBox("Zelena polja moraju biti ispunjena!", , "Upozorenje")
-        ElseIf RCHJEDNA < 140 And chbLM.Checked = True Or RCHJEDNA < 140 And chb1DM.Checked = True Or RCHJEDNA < 140 And chb1LA.Checked = True Or RCHJEDNA < 140 And chb1DA.Checked = True Or RCHDVA < 140 And chb2DM.Checked = True Or RCHDVA < 140 And chb2GM.Checked = True Or RCHDVA < 140 And chb2DA.Checked = True Or RCHDVA < 140 And chg2GA.Checked = True Then
+        ElseIf RCHJEDNA < 140 And chb1LM.Checked = True Or RCHJEDNA < 140 And chb1DM.Checked = True Or RCHJEDNA < 140 And chb1LA.Checked = True Or RCHJEDNA < 140 And chb1DA.Checked = True Or RCHDVA < 140 And chb2DM.Checked = True Or RCHDVA < 140 And chb2GM.Checked = True Or RCHDVA < 140 And chb2DA.Checked = True Or RCHDVA < 140 And chb2GA.Checked = True Then
             ' And binds tighter than Or, so the first size is checked only against the first-size
-            ' boxes (chbLM, chb1DM, chb1LA, chb1DA) and the second size only against the other
+            ' boxes (chb1LM, chb1DM, chb1LA, chb1DA) and the second size only against the other
             ' four. For example, 120 x 600 with only chb2DM checked is accepted.
             MsgBox("NE MOZE SE KANTIRATI!" & vbCrLf & "MINIMALNA SIRINA JE 140 mm" & vbCrLf & "U NAPOMENU NAVEDITE KOJU MJERU ZELITE!", , "Upozorenje")
             '***************************************************************
@@ -83,7 +83,7 @@ Partial Public Class Form1
 
             ' Unchecking fires each handler, which clears the edge text and code, so the next row
             ' starts with no edging.
-            chbLM.Checked = False
+            chb1LM.Checked = False
 
             chb2DM.Checked = False
 
@@ -97,7 +97,7 @@ Partial Public Class Form1
 
             chb1DA.Checked = False
 
-            chg2GA.Checked = False
+            chb2GA.Checked = False
 
 
             '***********************************
@@ -170,9 +170,9 @@ Partial Public Class Form1
             ' or clears them. The boxes therefore follow the row's own codes, and the row's edge
             ' names are copied after them.
             If Item.SubItems(11).Text = "M" Then
-                chbLM.Checked = True
+                chb1LM.Checked = True
             Else
-                chbLM.Checked = False
+                chb1LM.Checked = False
             End If
 
             If Item.SubItems(12).Text = "M" Then
@@ -212,9 +212,9 @@ Partial Public Class Form1
             End If
 
             If Item.SubItems(14).Text = "A" Then
-                chg2GA.Checked = True
+                chb2GA.Checked = True
             Else
-                chg2GA.Checked = False
+                chb2GA.Checked = False
             End If
 
             rtbKANTL.Text = Item.SubItems(6).Text
@@ -238,7 +238,7 @@ Partial Public Class Form1
             Dim RCHDVA As Integer
             Integer.TryParse(tb1MJERA.Text, RCHJEDNA)
             Integer.TryParse(tb2MJERA.Text, RCHDVA)
-            If RCHJEDNA < 140 And chbLM.Checked = True Or RCHJEDNA < 140 And chb1DM.Checked = True Or RCHJEDNA < 140 And chb1LA.Checked = True Or RCHJEDNA < 140 And chb1DA.Checked = True Or RCHDVA < 140 And chb2DM.Checked = True Or RCHDVA < 140 And chb2GM.Checked = True Or RCHDVA < 140 And chb2DA.Checked = True Or RCHDVA < 140 And chg2GA.Checked = True Then
+            If RCHJEDNA < 140 And chb1LM.Checked = True Or RCHJEDNA < 140 And chb1DM.Checked = True Or RCHJEDNA < 140 And chb1LA.Checked = True Or RCHJEDNA < 140 And chb1DA.Checked = True Or RCHDVA < 140 And chb2DM.Checked = True Or RCHDVA < 140 And chb2GM.Checked = True Or RCHDVA < 140 And chb2DA.Checked = True Or RCHDVA < 140 And chb2GA.Checked = True Then
                 MsgBox("NE MOZE SE KANTIRATI!" & vbCrLf & "MINIMALNA SIRINA JE 140 mm" & vbCrLf & "U NAPOMENU NAVEDITE KOJU MJERU ZELITE!", , "Upozorenje")
                 Exit Sub
             End If
@@ -269,7 +269,7 @@ Partial Public Class Form1
             tbNAPOMENA.Text = ""
 
 
-            chbLM.Checked = False
+            chb1LM.Checked = False
 
             chb2DM.Checked = False
 
@@ -283,7 +283,7 @@ Partial Public Class Form1
 
             chb1DA.Checked = False
 
-            chg2GA.Checked = False
+            chb2GA.Checked = False
 
             tb1MJERA.Focus()
 
@@ -296,9 +296,9 @@ Partial Public Class Form1
     ''' For each side, the M and A boxes exclude each other. Checking one sets the edge name and
     ''' code, and unchecking clears both.
     ''' </summary>
-    Private Sub chbLM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbLM.CheckedChanged
+    Private Sub chbLM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chb1LM.CheckedChanged
 
-        If chbLM.Checked = True Then
+        If chb1LM.Checked = True Then
 
             ' The A box must be unchecked before the text is set: its handler clears rtbKANTL and
             ' RichTextBox1, so doing it afterwards would wipe the melamine values written below.
@@ -309,7 +309,7 @@ Partial Public Class Form1
 
 
         End If
-        If chbLM.Checked = False Then
+        If chb1LM.Checked = False Then
 
             rtbKANTL.Text = ""
             RichTextBox1.Text = ""
@@ -323,7 +323,7 @@ Partial Public Class Form1
 
         If chb1LA.Checked = True Then
 
-            chbLM.Checked = False
+            chb1LM.Checked = False
 
 
             rtbKANTL.Text = cmbABS.Text
@@ -415,7 +415,7 @@ Partial Public Class Form1
 
         If chb2GM.Checked = True Then
 
-            chg2GA.Checked = False
+            chb2GA.Checked = False
 
             rtbKANTG.Text = cmbMEL.Text
             RichTextBox3.Text = "M"
@@ -428,9 +428,9 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chg2GA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chg2GA.CheckedChanged
+    Private Sub chg2GA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chb2GA.CheckedChanged
 
-        If chg2GA.Checked = True Then
+        If chb2GA.Checked = True Then
 
             chb2GM.Checked = False
 
@@ -439,7 +439,7 @@ Partial Public Class Form1
 
 
         End If
-        If chg2GA.Checked = False Then
+        If chb2GA.Checked = False Then
 
             rtbKANTG.Text = ""
             RichTextBox3.Text = ""

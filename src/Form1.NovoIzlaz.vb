@@ -21,13 +21,13 @@ Partial Public Class Form1
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents tbNAPOMENA As System.Windows.Forms.TextBox
     Friend WithEvents chb2DM As System.Windows.Forms.CheckBox
-    Friend WithEvents chbLM As System.Windows.Forms.CheckBox
+    Friend WithEvents chb1LM As System.Windows.Forms.CheckBox
     Friend WithEvents chb1LA As System.Windows.Forms.CheckBox
     Friend WithEvents chb2GM As System.Windows.Forms.CheckBox
     Friend WithEvents chb1DM As System.Windows.Forms.CheckBox
     Friend WithEvents chb2DA As System.Windows.Forms.CheckBox
     Friend WithEvents chb1DA As System.Windows.Forms.CheckBox
-    Friend WithEvents chg2GA As System.Windows.Forms.CheckBox
+    Friend WithEvents chb2GA As System.Windows.Forms.CheckBox
     Friend WithEvents btnNOVO As System.Windows.Forms.Button
     Friend WithEvents btnIZLAZ As System.Windows.Forms.Button
     Friend WithEvents btnOBRISI As System.Windows.Forms.Button

@@ -85,13 +85,13 @@ Partial Public Class Form1
     Private Sub Panel3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseDown
         ' The group flips only when all four boxes agree. A mixed state is left unchanged by
         ' the click.
-        If chbLM.Checked = True And chb2DM.Checked = True And chb1DM.Checked = True And chb2GM.Checked = True Then
-            chbLM.Checked = False
+        If chb1LM.Checked = True And chb2DM.Checked = True And chb1DM.Checked = True And chb2GM.Checked = True Then
+            chb1LM.Checked = False
             chb2DM.Checked = False
             chb1DM.Checked = False
             chb2GM.Checked = False
-        ElseIf chbLM.Checked = False And chb2DM.Checked = False And chb1DM.Checked = False And chb2GM.Checked = False Then
-            chbLM.Checked = True
+        ElseIf chb1LM.Checked = False And chb2DM.Checked = False And chb1DM.Checked = False And chb2GM.Checked = False Then
+            chb1LM.Checked = True
             chb2DM.Checked = True
             chb1DM.Checked = True
             chb2GM.Checked = True
@@ -100,16 +100,16 @@ Partial Public Class Form1
     End Sub
     Private Sub Panel4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel4.MouseDown
         ' As in Panel3, a mixed set of the four boxes is not changed.
-        If chb1LA.Checked = True And chb2DA.Checked = True And chb1DA.Checked = True And chg2GA.Checked = True Then
+        If chb1LA.Checked = True And chb2DA.Checked = True And chb1DA.Checked = True And chb2GA.Checked = True Then
             chb1LA.Checked = False
             chb2DA.Checked = False
             chb1DA.Checked = False
-            chg2GA.Checked = False
-        ElseIf chb1LA.Checked = False And chb2DA.Checked = False And chb1DA.Checked = False And chg2GA.Checked = False Then
+            chb2GA.Checked = False
+        ElseIf chb1LA.Checked = False And chb2DA.Checked = False And chb1DA.Checked = False And chb2GA.Checked = False Then
             chb1LA.Checked = True
             chb2DA.Checked = True
             chb1DA.Checked = True
-            chg2GA.Checked = True
+            chb2GA.Checked = True
         End If
 
     End Sub

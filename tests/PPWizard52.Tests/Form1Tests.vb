@@ -20,13 +20,13 @@ Public Class Form1Tests
                 Dim f = Main()
                 Piece(f, "600", "400", "2")
                 f.tbNAPOMENA.Text = "VRATA"
-                f.chbLM.Checked = True
+                f.chb1LM.Checked = True
                 f.chb2DA.Checked = True
                 f.btnPRIHVATI.PerformClick()
                 Assert.Equal({"1.", "600", "X", "400", "mm", "2", "MEL-ISTI", "ABS-ISTI", "", "", "VRATA", "M", "A", "", ""}, Columns(f.ListView1.Items(0)))
                 ' The fields are ready for the next piece, with no edging.
                 Assert.Equal({"0", "0", "1", ""}, {f.tb1MJERA.Text, f.tb2MJERA.Text, f.tbKOM.Text, f.tbNAPOMENA.Text})
-                Assert.False(f.chbLM.Checked OrElse f.chb2DA.Checked)
+                Assert.False(f.chb1LM.Checked OrElse f.chb2DA.Checked)
                 Piece(f, "300", "200", "1")
                 f.btnPRIHVATI.PerformClick()
                 Assert.Equal({"1.", "2."}, f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
@@ -43,12 +43,12 @@ Public Class Form1Tests
                 Assert.Equal({"Upozorenje"}, Answered)
                 ' Each size is checked only against the edges that run along it.
                 Piece(f, "120", "600", "1")
-                f.chbLM.Checked = True
+                f.chb1LM.Checked = True
                 Answer(DialogResult.OK)
                 f.btnPRIHVATI.PerformClick()
                 Assert.Equal(2, Answered.Count)
                 Assert.Empty(f.ListView1.Items)
-                f.chbLM.Checked = False
+                f.chb1LM.Checked = False
                 f.chb2DM.Checked = True
                 f.btnPRIHVATI.PerformClick()
                 Assert.Equal(2, Answered.Count)
@@ -62,14 +62,14 @@ Public Class Form1Tests
                 Dim f = Main()
                 Piece(f, "600", "400", "2")
                 f.chb1DM.Checked = True
-                f.chg2GA.Checked = True
+                f.chb2GA.Checked = True
                 f.btnPRIHVATI.PerformClick()
                 Piece(f, "300", "200", "1")
                 f.btnPRIHVATI.PerformClick()
                 f.ListView1.Items(0).Selected = True
                 Assert.Equal({"600", "400", "2"}, {f.tb1MJERA.Text, f.tb2MJERA.Text, f.tbKOM.Text})
                 Assert.Equal({False, False, True, False, False, False, False, True},
-                             {f.chbLM.Checked, f.chb2DM.Checked, f.chb1DM.Checked, f.chb2GM.Checked, f.chb1LA.Checked, f.chb2DA.Checked, f.chb1DA.Checked, f.chg2GA.Checked})
+                             {f.chb1LM.Checked, f.chb2DM.Checked, f.chb1DM.Checked, f.chb2GM.Checked, f.chb1LA.Checked, f.chb2DA.Checked, f.chb1DA.Checked, f.chb2GA.Checked})
                 f.tbKOM.Text = "5"
                 f.chb1DM.Checked = False
                 f.btnAZURIRAJ.PerformClick()
@@ -87,7 +87,7 @@ Public Class Form1Tests
                 Dim f = Main()
                 f.cmbMEL.SelectedItem = "MEL-DEKOR"
                 Piece(f, "600", "400", "1")
-                f.chbLM.Checked = True
+                f.chb1LM.Checked = True
                 f.btnPRIHVATI.PerformClick()
                 f.cmbMEL.SelectedItem = "MEL-ISTI"
                 Piece(f, "600", "400", "1")
@@ -98,7 +98,7 @@ Public Class Form1Tests
                 ' The next row's A box is checked although the M box of that side was.
                 f.ListView1.SelectedItems.Clear()
                 f.ListView1.Items(1).Selected = True
-                Assert.True(f.chb1LA.Checked AndAlso Not f.chbLM.Checked)
+                Assert.True(f.chb1LA.Checked AndAlso Not f.chb1LM.Checked)
                 f.btnAZURIRAJ.PerformClick()
                 Assert.Equal({"ABS-ISTI", "A"}, {f.ListView1.Items(1).SubItems(6).Text, f.ListView1.Items(1).SubItems(11).Text})
                 f.ListView1.SelectedItems.Clear()
@@ -116,23 +116,23 @@ Public Class Form1Tests
         Run(Sub()
                 Dim f = Main()
                 f.cmbMEL.SelectedItem = "MEL-DEKOR"
-                f.chbLM.Checked = True
+                f.chb1LM.Checked = True
                 Assert.Equal({"MEL-DEKOR", "M"}, {f.rtbKANTL.Text, f.RichTextBox1.Text})
                 f.chb1LA.Checked = True
-                Assert.False(f.chbLM.Checked)
+                Assert.False(f.chb1LM.Checked)
                 Assert.Equal({"ABS-ISTI", "A"}, {f.rtbKANTL.Text, f.RichTextBox1.Text})
                 f.chb1LA.Checked = False
                 Dim down = New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
                 Raise(f.Panel3, "OnMouseDown", down)
-                Assert.True(f.chbLM.Checked AndAlso f.chb2DM.Checked AndAlso f.chb1DM.Checked AndAlso f.chb2GM.Checked)
+                Assert.True(f.chb1LM.Checked AndAlso f.chb2DM.Checked AndAlso f.chb1DM.Checked AndAlso f.chb2GM.Checked)
                 Assert.Equal({"MEL-DEKOR", "MEL-DEKOR", "MEL-DEKOR", "MEL-DEKOR"}, {f.rtbKANTL.Text, f.rtbKANTDO.Text, f.rtbKANTD.Text, f.rtbKANTG.Text})
                 Raise(f.Panel3, "OnMouseDown", down)
-                Assert.False(f.chbLM.Checked OrElse f.chb2DM.Checked OrElse f.chb1DM.Checked OrElse f.chb2GM.Checked)
+                Assert.False(f.chb1LM.Checked OrElse f.chb2DM.Checked OrElse f.chb1DM.Checked OrElse f.chb2GM.Checked)
                 Raise(f.Panel4, "OnMouseDown", down)
-                Assert.True(f.chb1LA.Checked AndAlso f.chb2DA.Checked AndAlso f.chb1DA.Checked AndAlso f.chg2GA.Checked)
+                Assert.True(f.chb1LA.Checked AndAlso f.chb2DA.Checked AndAlso f.chb1DA.Checked AndAlso f.chb2GA.Checked)
                 f.chb2DA.Checked = False
                 Raise(f.Panel4, "OnMouseDown", down)
-                Assert.Equal({True, False, True, True}, {f.chb1LA.Checked, f.chb2DA.Checked, f.chb1DA.Checked, f.chg2GA.Checked})
+                Assert.Equal({True, False, True, True}, {f.chb1LA.Checked, f.chb2DA.Checked, f.chb1DA.Checked, f.chb2GA.Checked})
             End Sub)
     End Sub
 
@@ -168,7 +168,7 @@ Public Class Form1Tests
         f.tbKORISNIK.Text = "ANA"
         Piece(f, "600", "400", "2")
         f.tbNAPOMENA.Text = "VRATA"
-        f.chbLM.Checked = True
+        f.chb1LM.Checked = True
         f.btnPRIHVATI.PerformClick()
         Answer(DialogResult.Yes)
         f.btnSNIMI.PerformClick()
@@ -236,12 +236,12 @@ Public Class Form1Tests
         Run(Sub()
                 Dim f = Main()
                 Piece(f, "600", "400", "2")
-                f.chbLM.Checked = True
+                f.chb1LM.Checked = True
                 f.chb2DM.Checked = True
                 f.btnPRIHVATI.PerformClick()
                 Piece(f, "500", "300", "1")
                 f.chb1DA.Checked = True
-                f.chg2GA.Checked = True
+                f.chb2GA.Checked = True
                 f.btnPRIHVATI.PerformClick()
                 f.Button1.PerformClick()
                 Dim s = Forms.STATISTIKA
