@@ -49,9 +49,7 @@ Partial Public Class Form1
     ''' of the application; No leaves everything as it was.
     ''' </summary>
     Private Sub btnIZLAZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIZLAZ.Click
-        Dim u As Integer
-        u = MessageBox.Show("Zelite zatvoriti aplikaciju?", "Izlaz", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If u = DialogResult.Yes Then
+        If MessageBox.Show("Zelite zatvoriti aplikaciju?", "Izlaz", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Windows.Forms.Application.Exit()
         End If
 
@@ -62,8 +60,7 @@ Partial Public Class Form1
     ''' the same customer, and Cancel or closing the box changes nothing.
     ''' </summary>
     Private Sub btnNOVO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNOVO.Click
-        Dim result As Integer
-        result = MessageBox.Show("NOVI KUPAC ?", "Novi nalog", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+        Dim result As DialogResult = MessageBox.Show("NOVI KUPAC ?", "Novi nalog", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
         If result = DialogResult.Yes Then
             tbKUPAC.Text = ""
             cmbMATERIJAL.Text = ""
