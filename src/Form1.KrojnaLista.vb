@@ -108,7 +108,7 @@ Partial Public Class Form1
 
                 ' Renumbers every row from 1 after each add. For example, the third row shows
                 ' "3.".
-                ListView1.Items(I).Text = (I + 1) & ".".ToString
+                ListView1.Items(I).Text = (I + 1) & "."
 
             Next
 
@@ -130,7 +130,7 @@ Partial Public Class Form1
 
             ' The rows after the removed one move up, so they are numbered again from 1.
             For I As Integer = 0 To ListView1.Items.Count - 1
-                ListView1.Items(I).Text = (I + 1) & ".".ToString
+                ListView1.Items(I).Text = (I + 1) & "."
             Next
 
             tb1MJERA.Text = "0"
@@ -452,12 +452,9 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim date1 As DateTime
-        date1 = Now()
-
         ' Second resolution: two saves within the same second for the same user, customer and
         ' material get the same file names, and StreamWriter(path) overwrites an existing file.
-        tbDATETIME.Text = date1.ToString("yyMMdd_HHmmss")
+        tbDATETIME.Text = Now.ToString("yyMMdd_HHmmss")
 
         If tbKORISNIK.Text = "" Then
             MsgBox("Unesite ime korisnika")
@@ -470,14 +467,11 @@ Partial Public Class Form1
             Exit Sub
         End If
         '****************************************************************************
-        Dim DLGRES As Integer
-
-        Dim SFLD As String = Nothing
-        Dim SKUF As String = Nothing
+        Dim SFLD As String
+        Dim SKUF As String
 
 
-        DLGRES = MessageBox.Show("Snimi", "Snimi", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If DLGRES = DialogResult.Yes Then
+        If MessageBox.Show("Snimi", "Snimi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' The root folder is fixed and is created on first save.
             SFLD = "C:\PPLISTE"
 
@@ -489,7 +483,7 @@ Partial Public Class Form1
 
             ' One folder per user and customer, built straight from the text boxes. Characters
             ' that are not allowed in paths make CreateDirectory or StreamWriter throw.
-            SKUF = "C:\PPLISTE" & "\" & tbKORISNIK.Text & "_" & tbKUPAC.Text
+            SKUF = SFLD & "\" & tbKORISNIK.Text & "_" & tbKUPAC.Text
 
             If Directory.Exists(SKUF) Then
 
@@ -553,9 +547,7 @@ Partial Public Class Form1
 
         ' Reads the value "PPWizard" directly under HKEY_CURRENT_USER. If it is missing, the box
         ' keeps its current text.
-        Dim resposta As String = Registry.CurrentUser.GetValue("PPWizard", tbKORISNIK.Text)
-
-        tbKORISNIK.Text = resposta
+        tbKORISNIK.Text = Registry.CurrentUser.GetValue("PPWizard", tbKORISNIK.Text)
 
 
         ' Index 0 throws if the combo box has no items.
