@@ -14,18 +14,18 @@ Partial Public Class Form1
         Dim sb1, sp1, sd1, sg1, sa1, sa2, sa3, sa4 As Double
         Dim k, i As Double
         Dim n As Double
-        ' Items are late-bound Objects, so the sub-item text is converted to Double
-        ' implicitly. Non-numeric or empty text in columns 1, 3 or 5 throws.
-        For Each LI As Object In ListView1.Items
+        ' The sub-item text is converted to Double implicitly. Non-numeric or empty text in
+        ' columns 1, 3 or 5 throws.
+        For Each LI As ListViewItem In ListView1.Items
 
             ' Example: sub-items 600, 400 and count 2 give 0.6 × 0.4 × 2 = 0.48.
             n = n + ((LI.SubItems(1).Text / 1000) * (LI.SubItems(3).Text / 1000) * LI.SubItems(5).Text)
         Next
-        STATISTIKA.TextBox2.Text = Format(Val(n), "0.000")
+        STATISTIKA.TextBox2.Text = Format(n, "0.000")
 
         ' Columns 11 and 13 take the column 1 dimension, and columns 12 and 14 take the column
         ' 3 dimension. "M" codes add to k and "A" codes add to i. Any other text adds nothing.
-        For Each LI As Object In ListView1.Items
+        For Each LI As ListViewItem In ListView1.Items
             ' Every flag gets a value in both branches, so nothing carries over from the
             ' previous item.
             If LI.SubItems(11).Text = "M" Then
@@ -74,8 +74,8 @@ Partial Public Class Form1
             i = i + ((sa1 + sa2 + sa3 + sa4) * LI.SubItems(5).Text)
         Next
 
-        STATISTIKA.TextBox5.Text = Format(Val(k), "0.00")
-        STATISTIKA.TextBox6.Text = Format(Val(i), "0.00")
+        STATISTIKA.TextBox5.Text = Format(k, "0.00")
+        STATISTIKA.TextBox6.Text = Format(i, "0.00")
         STATISTIKA.TextBox1.Text = cmbMATERIJAL.Text
         STATISTIKA.TextBox3.Text = tbKUPAC.Text
         STATISTIKA.TextBox4.Text = ComboBox1.Text
